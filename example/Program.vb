@@ -1,5 +1,3 @@
-Imports VB_Win_Data_DataSets
-
 ' Holds two customers, finds one by its ID and writes the dataset as XML.
 Module Program
     Sub Main()

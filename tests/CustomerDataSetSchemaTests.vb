@@ -1,11 +1,3 @@
-Imports System.Data
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Schema
-Imports System.Xml.Serialization
-Imports VB_Win_Data_DataSets
-Imports Xunit
-
 Public Class CustomerDataSetSchemaTests
 
     Private Const SchemaNamespace As String = "http://tempuri.org/CustomerDataSetSchema.xsd"
