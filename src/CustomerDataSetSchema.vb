@@ -37,7 +37,7 @@ Public Class CustomerDataSetSchema
         If (Me.IsBinarySerialized(info, context) = True) Then
             ' In the binary path the base constructor has already restored the tables. Passing
             ' False skips rebinding the table's column fields, because the table's own
-            ' deserialization constructor (326) already does that.
+            ' deserialization constructor already does that.
             Me.InitVars(False)
             Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
             AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
@@ -262,7 +262,7 @@ Public Class CustomerDataSetSchema
         type.Particle = sequence
         Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
         ' When the set already holds schemas for this target namespace, it is searched for a
-        ' byte-identical copy before adding. The schema is added at 244 only when no identical
+        ' byte-identical copy before adding. The schema is added below only when no identical
         ' copy is found.
         If xs.Contains(dsSchema.TargetNamespace) Then
             Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
@@ -604,7 +604,7 @@ Public Class CustomerDataSetSchema
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            ' Clone and Copy rely on this returning the typed table. The cast at 504 would fail if
+            ' Clone and Copy rely on this returning the typed table. The cast in Clone would fail if
             ' it returned a plain DataTable.
             Return New CustomerDataTable
         End Function
