@@ -688,7 +688,7 @@ Public Class CustomerDataSetSchema
             Me.columnCustomer_ID.AllowDBNull = False
             Me.columnCustomer_ID.Unique = True
             ' These limits are in characters. For example, a Customer Name of 41 characters
-            ' exceeds the limit of 40 and is rejected when assigned.
+            ' exceeds the limit of 40 and is rejected once its row is in the table.
             Me.columnCustomer_Name.MaxLength = 40
             Me.columnContact_First_Name.MaxLength = 30
             Me.columnContact_Last_Name.MaxLength = 30
